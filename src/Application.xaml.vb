@@ -1,0 +1,4 @@
+Partial Public Class App
+    Inherits System.Windows.Application
+
+End Class
